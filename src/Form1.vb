@@ -86,8 +86,12 @@ Public Class Form1
     End Sub
     Private Sub DateStringToDate(ByVal sender As Object, _
         ByVal e As ConvertEventArgs)
-        ' The text is read in the current culture's date format.
-        e.Value = Convert.ToDateTime(e.Value)
+        ' The text is read in the current culture's date format; an empty box clears the date.
+        If e.Value = "" Then
+            e.Value = DBNull.Value
+        Else
+            e.Value = Convert.ToDateTime(e.Value)
+        End If
     End Sub
     Private Sub DecToCurrString(ByVal sender As Object, _
     ByVal e As ConvertEventArgs)
@@ -100,9 +104,14 @@ Public Class Form1
     End Sub
     Private Sub CurrStringToDec(ByVal sender As Object, _
         ByVal e As ConvertEventArgs)
-        ' Takes the text as a number in the current culture, e.g. "12,50" under German culture
-        ' gives 12.5.
-        e.Value = Convert.ToDecimal(e.Value)
+        ' Takes the text as a number in the current culture, with or without the currency sign
+        ' that DecToCurrString writes, e.g. "12,50" or "12,50 €" under German culture gives 12.5.
+        ' An empty box clears the amount.
+        If e.Value = "" Then
+            e.Value = DBNull.Value
+        Else
+            e.Value = Decimal.Parse(e.Value, Globalization.NumberStyles.Currency)
+        End If
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Label13.Text = "" Then
@@ -148,6 +157,8 @@ Public Class Form1
         Else
             CheckBox1.Checked = False
             bs.AddNew()
+            ' Mono's AddNew leaves the position on the previous record.
+            bs.Position = bs.Count - 1
             ' The new row has no Erst value yet, so the label is set to keep erstattet in the
             ' not-reimbursed view.
             Label10.Text = "False"
@@ -171,11 +182,20 @@ Public Class Form1
         If Label13.Text = "" Then
             MsgBox("Es wurde noch keine Datenbank geladen.", MsgBoxStyle.Exclamation, "Warnung!")
         Else
-            ' EndEdit commits the pending edit into dt so that da.Update sees it.
-            bs.EndEdit()
             If TextBox7.Text = "" Then
                 TextBox7.Text = Date.Today
             End If
+            ' Mono's EndEdit, unlike .NET's, does not take the controls' values into the row. They
+            ' are taken inside the row's edit, so that a new Belegdatum does not move the row in the
+            ' sort order before all of them are in.
+            If bs.Current IsNot Nothing Then
+                CType(bs.Current, DataRowView).BeginEdit()
+                For Each b As Binding In bs.CurrencyManager.Bindings
+                    b.WriteValue()
+                Next
+            End If
+            ' EndEdit commits the pending edit into dt so that da.Update sees it.
+            bs.EndEdit()
             da.Update(dt)
         End If
     End Sub
