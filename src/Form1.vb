@@ -239,7 +239,12 @@ Public Class Form1
             ' associated program starts.
             myStream = File.Open(myFile, FileMode.Open)
             myStream.Close()
-            Process.Start(Label1.Text)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                ' Mono's shell-execute does not open documents; the desktop's xdg-open does.
+                Process.Start("xdg-open", """" & Label1.Text & """")
+            Else
+                Process.Start(Label1.Text)
+            End If
         Catch ex As FileNotFoundException
             MsgBox("Die Datei existiert am angegebenen Ort nicht!" & vbLf & "Bitte überprüfen Sie den Speicherort der Datei.", MsgBoxStyle.Exclamation, "Warnung!")
             Return
