@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' The start and the forms Form2, Konfig and info, joined as the program joins them.
 Public Class FormTests
     Inherits Umgebung

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' The record jobs of Form1 on a database file made from the schema; each checks the file.
 Public Class RecordTests
     Inherits Umgebung

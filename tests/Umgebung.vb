@@ -1,5 +1,3 @@
-Imports System.IO
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Base of the tests: a registry and a database of their own, and Form1 as the program starts it.
