@@ -52,10 +52,6 @@ Public MustInherit Class Umgebung
         Return dt
     End Function
 
-    Protected Sub SetzeDbPfad(ByVal pfad As String)
-        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\MelmeLin\Bilcontrol").SetValue("dbpfad", pfad)
-    End Sub
-
     ' Shows the default instance of Form1, as the program's start does.
     Protected Function Starte() As Global.Arztrech.Form1
         Forms.Form1.Show()
@@ -63,9 +59,9 @@ Public MustInherit Class Umgebung
         Return Forms.Form1
     End Function
 
-    ' Starts the program on the test database.
+    ' Starts the program with dbpfad naming the test database.
     Protected Function StarteMitDb() As Global.Arztrech.Form1
-        SetzeDbPfad(Db)
+        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\MelmeLin\Bilcontrol").SetValue("dbpfad", Db)
         Return Starte()
     End Function
 
