@@ -208,7 +208,7 @@ Public Class Form1
         ' The comparison is case-sensitive. The bound Erst column shows "True" or "False", and
         ' CheckBox1_Click writes the same capitalised form.
         If Label10.Text = "True" Then
-            ' Setting Checked here raises CheckedChanged, which rewrites Label10 in lower case.
+            ' Setting Checked here raises CheckedChanged, which writes the same value to Label10.
             CheckBox1.Checked = True
             Me.BackColor = Color.LightGreen
             TextBox7.Visible = True
@@ -269,12 +269,11 @@ Public Class Form1
         End If
     End Sub
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        ' CheckedChanged fires before Click, so CheckBox1_Click's capitalised value is the one
-        ' that remains.
+        ' Writes the capitalised form that erstattet compares with.
         If CheckBox1.Checked = True Then
-            Label10.Text = "true"
+            Label10.Text = "True"
         Else
-            Label10.Text = "false"
+            Label10.Text = "False"
         End If
     End Sub
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click

@@ -17,6 +17,10 @@ Public Class RecordTests
     <Fact>
     Public Sub NavigationFolgtDemBelegdatumUndErst()
         Dim f = StarteMitDb()
+        ' First on the first record keeps it shown as reimbursed.
+        f.Button1.PerformClick()
+        Assert.True(f.CheckBox1.Checked)
+        Assert.Equal(Color.LightGreen, f.BackColor)
         f.Button3.PerformClick()
         Assert.Equal("R-2", f.TextBox1.Text)
         Assert.Equal(Color.LightPink, f.BackColor)
