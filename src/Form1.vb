@@ -18,6 +18,7 @@ Public Class Form1
             Return
         Else
             strdev = key.GetValue("dbpfad")
+            key.Close()
             Dim strpfad As New System.IO.FileInfo(strdev)
             If strpfad.Exists = False Then
                 MsgBox("Datenbankpfad nicht vorhanden," & vbLf & "Überprüfen Sie die Konfiguration.", MsgBoxStyle.Critical)
@@ -252,6 +253,8 @@ Public Class Form1
             MsgBox("Das angegebene Verzeichnis existiert nicht!" & vbLf & "Bitte überprüfen Sie den Verzeichnispfad.", MsgBoxStyle.Exclamation, "Warnung!")
             Return
         Catch ex As IOException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Warnung!")
+            Return
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Warnung!")
             Return
