@@ -38,9 +38,16 @@ Public Class Form1
         Dim cmb As OleDb.OleDbCommandBuilder = New OleDb.OleDbCommandBuilder(da)
 
         dt = New DataTable("Rechnung")
-        cn.Open()
-        da.Fill(dt)
-        cn.Close()
+        Try
+            cn.Open()
+            da.Fill(dt)
+        Catch ex As Exception
+            ' A file that is no database, or has no table Rechnung, is reported like a missing one.
+            MsgBox(ex.Message & vbLf & "Überprüfen Sie die Konfiguration.", MsgBoxStyle.Critical)
+            Return
+        Finally
+            cn.Close()
+        End Try
         bs.DataSource = dt
         ' A non-empty Label13 is the "database loaded" flag that the button handlers check.
         Label13.Text = strdev 'Speicherort der Datenbank anzeigen
@@ -319,9 +326,17 @@ Public Class Form1
         Dim cmb As OleDb.OleDbCommandBuilder = New OleDb.OleDbCommandBuilder(da)
 
         dt = New DataTable("Rechnung")
-        cn.Open()
-        da.Fill(dt)
-        cn.Close()
+        Try
+            cn.Open()
+            da.Fill(dt)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Warnung!")
+            ' The records shown still belong to the previous file; the buttons refuse them.
+            Label13.Text = ""
+            Return
+        Finally
+            cn.Close()
+        End Try
         bs.DataSource = dt
         'Textfelder mit Daten aus der DB befüllen
         For Each c As Control In New Control() {Label1, TextBox1, TextBox2, TextBox5, TextBox6, TextBox7, TextBox3, TextBox4, Label10}

@@ -12,6 +12,23 @@ Public Class FormTests
         Assert.Equal("", f.Label13.Text)
         Assert.Equal("", f.TextBox1.Text)
         Assert.Equal("", f.TextBox5.Text)
+        ' A dbpfad naming a file that is no database: a message, then the same empty window.
+        f.Dispose()
+        Forms.Form1 = Nothing
+        File.WriteAllText(Db, "keine Datenbank")
+        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\MelmeLin\Bilcontrol").SetValue("dbpfad", Db)
+        Dim meldungen As Integer = 0
+        Dim uhr As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler uhr.Tick, Sub()
+                                 For Each m As Form In New ArrayList(Application.OpenForms)
+                                     If m.GetType().Name = "MessageBoxForm" Then meldungen += 1 : m.Close()
+                                 Next
+                             End Sub
+        f = Starte()
+        uhr.Dispose()
+        Assert.Equal(1, meldungen)
+        Assert.True(f.Visible)
+        Assert.Equal("", f.Label13.Text)
     End Sub
 
     <Fact>
