@@ -16,7 +16,6 @@ Public Class FormTests
         f.Dispose()
         Forms.Form1 = Nothing
         File.WriteAllText(Db, "keine Datenbank")
-        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\MelmeLin\Bilcontrol").SetValue("dbpfad", Db)
         Dim meldungen As Integer = 0
         Dim uhr As New Timer With {.Interval = 100, .Enabled = True}
         AddHandler uhr.Tick, Sub()
@@ -24,7 +23,7 @@ Public Class FormTests
                                      If m.GetType().Name = "MessageBoxForm" Then meldungen += 1 : m.Close()
                                  Next
                              End Sub
-        f = Starte()
+        f = StarteMitDb()
         uhr.Dispose()
         Assert.Equal(1, meldungen)
         Assert.True(f.Visible)
