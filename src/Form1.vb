@@ -54,7 +54,7 @@ Public Class Form1
         Me.Label1.DataBindings.Add("Text", bs, "Speicherort")
         Me.TextBox1.DataBindings.Add("Text", bs, "RNr")
         Me.TextBox2.DataBindings.Add("Text", bs, "Name")
-        'Die nächsten drei Vertiefte müssen konvertiert werden
+        'Die nächsten drei Felder müssen konvertiert werden
         'Daher mit Binding initialisiert
         Dim b6 As New Binding("Text", bs, "RDatum")
         AddHandler b6.Format, AddressOf DateToDateString
@@ -68,7 +68,7 @@ Public Class Form1
         AddHandler b8.Format, AddressOf DateToDateString
         AddHandler b8.Parse, AddressOf DateStringToDate
         Me.TextBox7.DataBindings.Add(b8)
-        'Die folgenden zwei Vertiefte müssen konvertiert werden
+        'Die folgenden zwei Felder müssen konvertiert werden
         Dim b3 As New Binding("Text", bs, "RBetrag")
         AddHandler b3.Format, AddressOf DecToCurrString
         AddHandler b3.Parse, AddressOf CurrStringToDec
@@ -348,7 +348,7 @@ Public Class Form1
         Me.Label1.DataBindings.Add("Text", bs, "Speicherort")
         Me.TextBox1.DataBindings.Add("Text", bs, "RNr")
         Me.TextBox2.DataBindings.Add("Text", bs, "Name")
-        'Die nächsten drei Vertiefte müssen konvertiert werden
+        'Die nächsten drei Felder müssen konvertiert werden
         'Daher mit Binding initialisiert
         Dim b6 As New Binding("Text", bs, "RDatum")
         AddHandler b6.Format, AddressOf DateToDateString
@@ -362,7 +362,7 @@ Public Class Form1
         AddHandler b8.Format, AddressOf DateToDateString
         AddHandler b8.Parse, AddressOf DateStringToDate
         Me.TextBox7.DataBindings.Add(b8)
-        'Die folgenden zwei Vertiefte müssen konvertiert werden
+        'Die folgenden zwei Felder müssen konvertiert werden
         Dim b3 As New Binding("Text", bs, "RBetrag")
         AddHandler b3.Format, AddressOf DecToCurrString
         AddHandler b3.Parse, AddressOf CurrStringToDec
