@@ -10,22 +10,21 @@ Public Class Form1
         Dim key As RegistryKey
         key = Registry.CurrentUser.OpenSubKey("Software\MelmeLin\Bilcontrol", True)
 
-        Dim strdev As Object
+        Dim dbpfad As Object
         ' Returning here also skips MyBase.OnLoad, and Label13 stays empty, so every button
         ' refuses to act until a database is loaded through the menu.
         If key Is Nothing Then
-            strdev = Nothing
             Return
         Else
-            strdev = key.GetValue("dbpfad")
+            dbpfad = key.GetValue("dbpfad")
             key.Close()
-            Dim strpfad As New System.IO.FileInfo(strdev)
-            If strpfad.Exists = False Then
+            Dim dbdatei As New System.IO.FileInfo(dbpfad)
+            If dbdatei.Exists = False Then
                 MsgBox("Datenbankpfad nicht vorhanden," & vbLf & "Überprüfen Sie die Konfiguration.", MsgBoxStyle.Critical)
                 Return
             End If
         End If
-        Dim db As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & strdev & ";"
+        Dim db As String = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & dbpfad & ";"
         Dim cn As New OleDbConnection(db)
         Dim strSql As String = "SELECT * FROM Rechnung"
 
@@ -50,7 +49,7 @@ Public Class Form1
         End Try
         bs.DataSource = dt
         ' A non-empty Label13 is the "database loaded" flag that the button handlers check.
-        Label13.Text = strdev 'Speicherort der Datenbank anzeigen
+        Label13.Text = dbpfad 'Speicherort der Datenbank anzeigen
         Me.Label1.DataBindings.Add("Text", bs, "Speicherort")
         Me.TextBox1.DataBindings.Add("Text", bs, "RNr")
         Me.TextBox2.DataBindings.Add("Text", bs, "Name")
