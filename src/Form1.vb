@@ -238,8 +238,7 @@ Public Class Form1
         Dim myStream As FileStream
         Dim myFile As String
         myFile = Label1.Text
-        Dim is_busy As Boolean
-        is_busy = func_check_file_use(myFile)
+        func_check_file_use(myFile)
 
         Try
             ' Opening and closing the file at once checks that it can be reached before the
